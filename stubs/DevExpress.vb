@@ -87,7 +87,7 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
         Private ReadOnly owner As TextEdit
         Public Event MouseUp As MouseEventHandler
-        Public Property AllowFocused As Boolean = True
+        Public Property AllowFocused As Boolean
         Public Property [ReadOnly] As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
@@ -116,7 +116,7 @@ Namespace DevExpress.LookAndFeel
 
     Public Class UserLookAndFeel
         Public Property SkinName As String
-        Public Property UseDefaultLookAndFeel As Boolean = True
+        Public Property UseDefaultLookAndFeel As Boolean
     End Class
 
     Public Class DefaultLookAndFeel
