@@ -42,8 +42,7 @@ Public Class Form1Tests
                 form.Close()
             End Sub
         AddHandler Application.Idle, closeIt
-        Dim main = GetType(Form1).Assembly.EntryPoint
-        main.Invoke(Nothing, If(main.GetParameters().Length = 0, Nothing, {New String() {}}))
+        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing)
         RemoveHandler Application.Idle, closeIt
         Assert.Equal("Rich Calculator", title)
         Assert.Equal("0", display)
