@@ -145,13 +145,15 @@ Public Class Form1
         ZeroSub()
     End Sub
     ''' <summary>
-    ''' Zero is appended only to a non-empty display, so it never starts a number.
+    ''' Zero is appended only to a number being entered; otherwise it is shown alone and left
+    ''' for the next digit to replace, so a number never starts with a leading zero.
     ''' </summary>
     Public Sub ZeroSub()
-        If inputStatus = True Then
-            If txtInput.Text.Length >= 1 Then
-                txtInput.Text &= Me.cmd0.Text
-            End If
+        If inputStatus = True AndAlso txtInput.Text.Length >= 1 Then
+            txtInput.Text &= Me.cmd0.Text
+        Else
+            Me.txtInput.Text = Me.cmd0.Text
+            inputStatus = False
         End If
     End Sub
 
@@ -159,11 +161,16 @@ Public Class Form1
         DecimalSub()
     End Sub
     Public Sub DecimalSub() ' Decimal button to add decimal to your number input
-        ' Only the display text is checked, not hasDecimal or inputStatus, so "." is also
-        ' appended to a shown result: 5 becomes "5.".
-        If InStr(txtInput.Text, ".") > 0 Then ' you can use only 1 decimal in your input.. so if there is 1 ignore this button...
+        ' A shown result or an empty display starts a new number at "0", so the display never
+        ' holds a lone point. The point is the one CDbl reads in the current culture.
+        Dim strPoint As String = Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
+        If inputStatus = False OrElse txtInput.Text.Length = 0 Then
+            txtInput.Text = "0"
+            inputStatus = True
+        End If
+        If InStr(txtInput.Text, strPoint) > 0 Then ' you can use only 1 decimal in your input.. so if there is 1 ignore this button...
         Else
-            txtInput.Text &= "." ' but if there is no 1 yet @ your input.. add . in your input
+            txtInput.Text &= strPoint ' but if there is no 1 yet @ your input.. add . in your input
         End If
     End Sub
     Private Sub cmdDecimalold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -271,6 +278,7 @@ Public Class Form1
             ' This is Double division, so 0 gives Infinity rather than an exception, and the
             ' result goes back to the display by implicit conversion to text.
             txtInput.Text = 1 / CDbl(txtInput.Text)
+            inputStatus = False
         End If
     End Sub
 
@@ -278,8 +286,8 @@ Public Class Form1
         EqualsSub()
     End Sub
     Public Sub EqualsSub()
-        ' Equals does nothing while the stored total valHolder1 is 0.
-        If txtInput.Text.Length <> 0 AndAlso valHolder1 <> 0 Then
+        ' Equals does nothing while no operation is pending.
+        If txtInput.Text.Length <> 0 AndAlso calcFunc <> String.Empty Then
             CalculateTotals()
             ' With calcFunc cleared, the next operator press takes the displayed result as a
             ' new first operand.
@@ -318,6 +326,7 @@ Public Class Form1
             tmpValue = Math.Sqrt(tmpValue)
             txtInput.Text = tmpValue
             hasDecimal = False
+            inputStatus = False
         End If
     End Sub
 
@@ -409,8 +418,8 @@ Public Class Form1
         If (Control.ModifierKeys = CTRL) Then Exit Sub '<--CTRL pressed with some other key
         If (Control.ModifierKeys = CTRLALT) Then Exit Sub '<--CTRL+ALT pressed with some other key
 
-        ' Select Case runs only the first Case that matches, so a key listed in two cases only
-        ' reaches the earlier one.
+        ' Select Case runs only the first Case that matches, so Shift+8 is kept out of the digit
+        ' case to reach Multiply.
         Select Case e.KeyCode 'Select your numbers and symbol(operator)
             Case Keys.D1, Keys.NumPad1
                 OneSub()
@@ -426,7 +435,7 @@ Public Class Form1
                 SixSub()
             Case Keys.D7, Keys.NumPad7
                 SevenSub()
-            Case Keys.D8, Keys.NumPad8
+            Case If(e.Shift, Keys.None, Keys.D8), Keys.NumPad8
                 EightSub()
             Case Keys.D9, Keys.NumPad9
                 NineSub()

@@ -53,6 +53,15 @@ Public Class Form1Tests
         Assert.Equal("123", Clicked("1", "2", "3"))
         Assert.Equal("5.25", Clicked("5", ".", "2", ".", "5"))
         Assert.Equal("5", Clicked("0", "5"))
+        Assert.Equal("2", Clicked(".", "+", "2", "="))
+        ' The point is the one the current culture reads.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal("2,5", Clicked("1", ".", "5", "+", "1", "="))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -60,6 +69,8 @@ Public Class Form1Tests
         Assert.Equal("1024", Clicked("2", "x^", "1", "0", "="))
         Assert.Equal("20", Clicked("2", "+", "3", "*", "4", "="))
         Assert.Equal("2.5", Clicked("9", "-", "4", "/", "2", "="))
+        Assert.Equal("0", Clicked("5", "*", "0", "="))
+        Assert.Equal("0", Clicked("3", "-", "3", "*", "2", "="))
     End Sub
 
     <Fact>
@@ -80,6 +91,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub KeyboardWorksTheCalculator()
         Assert.Equal("12", Typed(Keys.D9, Keys.Add, Keys.NumPad3, Keys.Enter))
+        Assert.Equal("12", Typed(Keys.D3, Keys.D8 Or Keys.Shift, Keys.D4, Keys.Enter))
         Assert.Equal("3", Typed(Keys.D9, Keys.Subtract, Keys.D3, Keys.Multiply, Keys.D2, Keys.Divide, Keys.D4, Keys.Enter))
         Assert.Equal("1", Typed(Keys.D1, Keys.D2, Keys.Back))
         For Each clearKey In {Keys.Delete, Keys.C, Keys.Escape}
@@ -113,12 +125,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EmptyOrZeroStatesAreLeftAlone()
-        ' = does nothing while the stored total is 0.
+        ' = does nothing while no operation is pending.
         Assert.Equal("3", Clicked("3", "="))
         ' Operators and functions do nothing on the empty display an operator leaves.
         Assert.Equal("8", Clicked("5", "+", "√", "1/x", "+/-", "*", "3", "="))
         ' After =, the next digit starts a new number.
         Assert.Equal("4", Clicked("2", "+", "3", "=", "4"))
+        Assert.Equal("0.5", Clicked("2", "+", "3", "=", ".", "5"))
     End Sub
 
 End Class
