@@ -157,7 +157,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub NewestDecemial() Handles cmdDecimal.Click
+    Private Sub cmdDecimal_Click() Handles cmdDecimal.Click
         DecimalSub()
     End Sub
     Public Sub DecimalSub() ' Decimal button to add decimal to your number input
