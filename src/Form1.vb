@@ -410,8 +410,8 @@ Public Class Form1
         txtInput.Focus()
     End Sub
     Private Async Sub Form1_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyUp, txtInput.KeyUp
-        Const CTRL As Integer = 131072 '<--Hex is 0x20000
-        Const CTRLALT As Integer = 393216 '<--Hex is 0x60000
+        Const CTRL As Keys = Keys.Control
+        Const CTRLALT As Keys = Keys.Control Or Keys.Alt
 
         ' ModifierKeys must equal these values exactly, so a combination that also holds Shift
         ' still falls through to the Select Case.
