@@ -9,7 +9,6 @@ Public Class Form1
     ''' Holds the last second operand, read from the display by CalculateTotals.
     ''' </summary>
     Private valHolder2 As Double
-    Private tmpValue As Double
     Private hasDecimal As Boolean
     Private inputStatus As Boolean 'used to check if it is the first number entered.
     Private clearText As Boolean 'used to check if first number is entered.
@@ -321,10 +320,8 @@ Public Class Form1
 
     Private Sub cmdSqrRoot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSqrRoot.Click
         If txtInput.Text.Length <> 0 Then
-            tmpValue = CDbl(txtInput.Text)
             ' A negative entry gives NaN.
-            tmpValue = Math.Sqrt(tmpValue)
-            txtInput.Text = tmpValue
+            txtInput.Text = Math.Sqrt(CDbl(txtInput.Text))
             hasDecimal = False
             inputStatus = False
         End If
@@ -335,14 +332,12 @@ Public Class Form1
     End Sub
     Public Sub BackspaceSub()
         Dim strTmp As String
-        Dim lngStringLength As Integer
         If txtInput.Text.Length > 0 Then
             strTmp = txtInput.Text(txtInput.Text.Length - 1) 'Capture last value to test if it's a decimal point.
             If strTmp = "." Then
                 hasDecimal = False
             End If
-            lngStringLength = txtInput.Text.Length
-            txtInput.Text = txtInput.Text.Remove(lngStringLength - 1, 1)
+            txtInput.Text = txtInput.Text.Remove(txtInput.Text.Length - 1, 1)
         End If
 
 
