@@ -465,7 +465,7 @@ Public Class Form1
     cmd6.MouseUp, cmd7.MouseUp, cmd8.MouseUp, cmd9.MouseUp, cmd0.MouseUp, cmdPlusMinus.MouseUp, cmdDecimal.MouseUp, _
     cmdAdd.MouseUp, cmdSubtract.MouseUp, cmdMultiply.MouseUp, cmdDivide.MouseUp, cmdPowerOf.MouseUp, cmdSqrRoot.MouseUp, _
     cmdInverse.MouseUp, cmdEqual.MouseUp, cmdBackspace.MouseUp, cmdClearEntry.MouseUp, CmdClearAll.MouseUp, _
-    txtInput.Properties.MouseUp, txtInput.MouseUp, txtInput.MouseUp
+    txtInput.Properties.MouseUp, txtInput.MouseUp
         Me.Focus()
         MyBase.Focus()
     End Sub
